@@ -36,7 +36,7 @@ Partial Public NotInheritable Class frm03LiesMichViewer
         Me.tooFuss = New System.Windows.Forms.ToolStrip
         Me.tooBtn_LiesMich = New System.Windows.Forms.ToolStripButton
         Me.tooBtn_Versionshinweise = New System.Windows.Forms.ToolStripButton
-        Me.rtbBeschreibung = New System.Windows.Forms.RichTextBox
+        Me.rtbBeschreibung = New YARCGUI.nmsSteuerelemente.EnrichedTextBox
         Me.lblTitel = New System.Windows.Forms.Label
         Me.tlpBase.SuspendLayout()
         Me.tlpKopf.SuspendLayout()
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class frm03LiesMichViewer
     Private WithEvents btnOK As System.Windows.Forms.Button
     Private WithEvents tlpBase As System.Windows.Forms.TableLayoutPanel
     Private WithEvents tlpKopf As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents rtbBeschreibung As System.Windows.Forms.RichTextBox
+    Friend WithEvents rtbBeschreibung As YARCGUI.nmsSteuerelemente.EnrichedTextBox
     Private WithEvents tooFuss As System.Windows.Forms.ToolStrip
     Private WithEvents tooBtn_LiesMich As System.Windows.Forms.ToolStripButton
     Private WithEvents LabelCopyright As System.Windows.Forms.Label
