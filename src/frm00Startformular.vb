@@ -122,11 +122,6 @@ Public Class frm00Startformular
         End Select
     End Sub
 
-    Private Sub mnuProtokolle_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuProtokolle.Click
-        Dim Betrachter As New frm03ProtokolleMDI
-        Betrachter.Show()
-    End Sub
-
     Private Sub mnuLogAnzeigen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuLogAnzeigen.Click
         Mo_Logfunktionen.s_ZeigeLog_mit_Standardanwendung()
     End Sub
