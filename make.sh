@@ -25,10 +25,10 @@ anzeige() {
 
 case "$1" in
   test)
-    dotnet build tests/YARCGUI.Tests.vbproj -c Release -o build/tests -v q -nologo
-    cp -r build/libyarcgui_stubs.so build/robocopy build/tests/
+    dotnet build tests/YARCGUI.Tests.vbproj -c Release -o build-tests -v q -nologo
+    cp -r build/libyarcgui_stubs.so build/robocopy build-tests/
     anzeige
-    mono build/tests/xunit.console.exe build/tests/YARCGUI.Tests.dll -noappdomain -parallel none | tee build/tests/ausgabe.txt
+    mono build-tests/xunit.console.exe build-tests/YARCGUI.Tests.dll -noappdomain -parallel none | tee build-tests/ausgabe.txt
     ;;
   start)
     anzeige
