@@ -54,6 +54,10 @@ Partial Public Class frm00Startformular
         Dim Ergebnis As String = Gelaufen & " Aufträge ausgeführt, " & Fehler & " Fehler."
         If Mo_Logfunktionen.ppAbbruch Then Ergebnis &= " Abbruch durch den Benutzer."
         Me.ppLogZeilen(New String() {Ergebnis}) = If(Fehler > 0 OrElse Mo_Logfunktionen.ppAbbruch, 1, 0)
+        If Not Me.m_Einstellungen.pp_KeineBallontipps Then
+            Me.nicTaskleiste.ShowBalloonTip(10000, Globales.ProduktBezeichnung, Ergebnis, If(Fehler > 0, ToolTipIcon.Warning, ToolTipIcon.Info))
+        End If
+        If Me.mnuHerunterfahren.Checked Then Call New klsHerunterfahren().s_Herunterfahren(False)
         Me.m_Laeuft = False
         Me.mnuStarten.Enabled = True
         Me.mnuAbbrechen.Enabled = False

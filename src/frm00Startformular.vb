@@ -88,6 +88,37 @@ Public Class frm00Startformular
         End Try
     End Sub
 
+    ''' <summary>
+    ''' With the tray setting the window starts hidden; with AutoLauf the checked jobs run after
+    ''' 10 seconds in which Abbrechen stops it, and then the program ends.
+    ''' </summary>
+    Private Sub frm00Startformular_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Me.nicTaskleiste.Visible = True
+        If Me.m_Einstellungen.pp_Taskleistensymbolstart Then Me.Hide()
+        If Not Me.m_Einstellungen.pp_AutoLauf Then Return
+        Me.ppLogZeilen = New String() {"Autorun: die Aufträge starten in 10 Sekunden (Abbrechen bricht ab)."}
+        Mo_Logfunktionen.ppAbbruch = False
+        Me.mnuAbbrechen.Enabled = True
+        Dim Ende As Date = Now.AddSeconds(10)
+        Do While Now < Ende AndAlso Not Mo_Logfunktionen.ppAbbruch
+            My.Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Me.mnuAbbrechen.Enabled = False
+        If Mo_Logfunktionen.ppAbbruch Then
+            Me.ppLogZeilen(New String() {"Autorun abgebrochen."}) = 1
+            Return
+        End If
+        Me.s_AuftraegeStarten()
+        Me.Close()
+    End Sub
+
+    Private Sub nicTaskleiste_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles nicTaskleiste.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
+    End Sub
+
     Private Sub frm00Startformular_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         Mo_Logfunktionen.ppAbbruch = True
         Dim Position As New klsFensterPosition
