@@ -232,12 +232,35 @@ Public Class frm03ProtokolleMDI
             .Filter = "Alle Dateien (*.*)|*.*"
             If .ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 Dim newPath As String = .FileName
-
-
+                s_SpeichernUnter(newPath)
             End If
         End With
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Saves the active log to newPath: as in s_DateiLaden, an .rtf log as rich text, any other in
+    ''' the child's character set.
+    ''' </summary>
+    Friend Sub s_SpeichernUnter(ByVal newPath As String)
+        Try
+            If MdiChildren.Length > 0 Then
+                Dim ff As frm03Protokoll = DirectCast(Me.ActiveMdiChild, frm03Protokoll)
+                If System.IO.Path.GetExtension(ff.ppProtokoll).ToLower.Equals(".rtf") Then
+                    ff.ETB00.SaveFile(newPath, RichTextBoxStreamType.RichText)
+                Else
+                    System.IO.File.WriteAllText(newPath, ff.ETB00.Text, ff.ppZeichensatz)
+                End If
+            Else
+                MessageBox.Show("Kein Protokoll geöffnet.", _
+                 "Speichern nicht möglich!", _
+                 MessageBoxButtons.OK, _
+                 MessageBoxIcon.Exclamation)
+            End If
+        Catch ex As Exception
+            Mo_Logfunktionen.s_EX(ex)
+        End Try
     End Sub
 
     Private Sub btnExit_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click

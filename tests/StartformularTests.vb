@@ -1,17 +1,91 @@
+Imports System.Drawing.Printing
 Imports YARCGUI
+Imports YARCGUI.nmsLogging
+Imports YARCGUI.nmsSteuerelemente
 
 Public Class StartformularTests
 
     <Fact>
     Public Sub Start_zeigt_Einstellungen_und_Bereinigung_im_Log()
-        Dim Haupt As frm00Startformular = Global.YARCGUI.My.MyProject.Forms.frm00Startformular
-        Haupt.Show()
-        Dim Texte As New List(Of String)
-        For Each Zeile As ListViewItem In Haupt.lvwLog.Items
-            Texte.Add(Zeile.SubItems(2).Text)
-        Next
+        Dim Texte As List(Of String) = Meldungen(Hauptfenster())
         Assert.Contains(Texte, Function(T) T.StartsWith("Einstellung"))
-        Assert.Contains(Texte, Function(T) T.Contains("Protokoll"))
+        Assert.Contains(Texte, Function(T) T.Contains("Protokoll") AndAlso T.EndsWith("gelöscht."))
+    End Sub
+
+    <Fact>
+    Public Sub LogZeilen_markieren_Fehler_und_gehen_ins_Programmlog()
+        Dim Fenster As frm00Startformular = Hauptfenster()
+        Dim Kennung As String = Guid.NewGuid.ToString
+        Fenster.ppLogZeilen(New String() {"Fehler " & Kennung}) = 2
+        Fenster.ppLogZeilen = New String() {"Info " & Kennung}
+        Dim Zeilen As ListView.ListViewItemCollection = Fenster.lvwLog.Items
+        Assert.Equal(Color.Red, Zeilen(Zeilen.Count - 2).ForeColor)
+        Assert.NotEqual(Color.Red, Zeilen(Zeilen.Count - 1).ForeColor)
+        Dim Log As String = File.ReadAllText(Mo_Logfunktionen.ppLogDatei, System.Text.Encoding.Default)
+        Assert.Contains("Fehler: Fehler " & Kennung, Log)
+        Assert.Contains("Info " & Kennung, Log)
+    End Sub
+
+    <Fact>
+    Public Sub Fensterposition_wird_beim_Schliessen_gespeichert_und_beim_Start_gesetzt()
+        Dim Erstes As New frm00Startformular
+        Erstes.Show()
+        Erstes.Bounds = New Rectangle(40, 50, 700, 500)
+        Erstes.Close()
+        Dim Zweites As New frm00Startformular
+        Zweites.Show()
+        Assert.Equal(New Size(700, 500), Zweites.Size)
+        Zweites.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Dialoge_laden_ihre_Bilder()
+        Using Betrachter As New frm03ProtokolleMDI, Einstellungen As New frm01EinstellungsEditor
+            Assert.Equal(14, Betrachter.pix16.Images.Count)
+            Assert.Equal(2, Einstellungen.iml32.Images.Count)
+        End Using
+        Assert.False(String.IsNullOrEmpty(YARCGUI.My.Resources.KeinAuftragSelektiert))
+    End Sub
+
+    <Fact>
+    Public Sub Info_zeigt_Ueberschriften_fett()
+        Using Info As New frm03LiesMichViewer("YARCGUI")
+            Info.Show()
+            Dim Fund As Integer = Info.rtbBeschreibung.Find("Anmerkung:", 0, RichTextBoxFinds.MatchCase)
+            Assert.True(Fund > 0)
+            Assert.True(Info.rtbBeschreibung.SelectionFont.Bold)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Find_markiert_den_Treffer_und_geht_weiter()
+        Using Box As New EnrichedTextBox
+            Box.Text = "abc Wort def Wort"
+            Assert.Equal(4, Box.Find("Wort", 0, RichTextBoxFinds.None))
+            Assert.Equal(4, Box.SelectionStart)
+            Assert.Equal(4, Box.SelectionLength)
+            Assert.Equal(13, Box.Find("wort", Box.SelectionStart + 1, RichTextBoxFinds.None))
+            Assert.Equal(-1, Box.Find("Wort", Box.SelectionStart + 1, RichTextBoxFinds.None))
+            Assert.Equal(-1, Box.Find("wort", 0, RichTextBoxFinds.MatchCase))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Print_geht_ueber_mehrere_Seiten()
+        Using Box As New EnrichedTextBox, Bild As New Bitmap(400, 400), G As Graphics = Graphics.FromImage(Bild)
+            Box.Text = String.Join(Environment.NewLine, Enumerable.Repeat("Eine Zeile des Protokolls.", 200))
+            Dim Seite As New PrintPageEventArgs(G, New Rectangle(10, 10, 300, 300), New Rectangle(0, 0, 400, 400), New PageSettings)
+            Dim Seiten As Integer = 0
+            Dim Ab As Integer = 0
+            Do While Ab < Box.TextLength
+                Dim Weiter As Integer = Box.Print(Ab, Box.TextLength, Seite)
+                Assert.True(Weiter > Ab)
+                Ab = Weiter
+                Seiten += 1
+            Loop
+            Assert.Equal(Box.TextLength, Ab)
+            Assert.True(Seiten > 1)
+        End Using
     End Sub
 
 End Class

@@ -1,0 +1,61 @@
+Imports YARCGUI
+
+''' <summary>
+''' The program's main window as the program itself holds it (the default instance), and what the
+''' tests share.
+''' </summary>
+Module Programm
+
+    Function Hauptfenster() As frm00Startformular
+        Dim Fenster As frm00Startformular = Global.YARCGUI.My.MyProject.Forms.frm00Startformular
+        If Not Fenster.Visible Then Fenster.Show()
+        Return Fenster
+    End Function
+
+    ''' <summary>
+    ''' The texts of the log list of Fenster.
+    ''' </summary>
+    Function Meldungen(ByVal Fenster As frm00Startformular) As List(Of String)
+        Dim Texte As New List(Of String)
+        For Each Zeile As ListViewItem In Fenster.lvwLog.Items
+            Texte.Add(Zeile.SubItems(2).Text)
+        Next
+        Return Texte
+    End Function
+
+    Function NeuerOrdner() As String
+        Dim Ordner As String = Path.Combine(Path.GetTempPath(), "yarcgui-test-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Ordner)
+        Return Ordner
+    End Function
+
+    Function Auftrag(ByVal Quelle As String, ByVal Ziel As String, ByVal Optionen As String) As KL_RCAuftrag
+        Dim Neu As New KL_RCAuftrag
+        With Neu
+            .Quelle = Quelle
+            .Ziel = Ziel
+            .Optionen = Optionen
+            .RCVersion = "XP027"
+            .Markiert = True
+        End With
+        Return Neu
+    End Function
+
+    ''' <summary>
+    ''' Runs Aktion on the message loop while a modal dialog is open, as soon as one is.
+    ''' </summary>
+    Sub BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T))
+        Dim Zeitgeber As New Timer With {.Interval = 100}
+        AddHandler Zeitgeber.Tick, Sub()
+                                       For Each Offen As Form In Application.OpenForms
+                                           If TypeOf Offen Is T AndAlso Offen.Visible Then
+                                               Zeitgeber.Stop()
+                                               Aktion(DirectCast(Offen, T))
+                                               Return
+                                           End If
+                                       Next
+                                   End Sub
+        Zeitgeber.Start()
+    End Sub
+
+End Module
