@@ -113,7 +113,7 @@ Public Class frm00Startformular
         Me.Close()
     End Sub
 
-    Private Sub nicTaskleiste_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles nicTaskleiste.DoubleClick
+    Friend Sub nicTaskleiste_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles nicTaskleiste.DoubleClick
         Me.Show()
         Me.WindowState = FormWindowState.Normal
         Me.Activate()
