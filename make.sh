@@ -27,6 +27,7 @@ case "$1" in
   test)
     dotnet build tests/YARCGUI.Tests.vbproj -c Release -o build-tests -v q -nologo
     cp -r build/libyarcgui_stubs.so build/robocopy build-tests/
+    rm -rf build-tests/Konf build-tests/Logs build-tests/Ausg
     anzeige
     mono build-tests/xunit.console.exe build-tests/YARCGUI.Tests.dll -noappdomain -parallel none | tee build-tests/ausgabe.txt
     ;;
