@@ -308,7 +308,7 @@ Public Module Mo_Logfunktionen
                 ' Opens the file with its associated application. Process.Start can return Nothing
                 ' when no new process is started. WaitForExit blocks the calling thread until the
                 ' viewer is closed.
-                Dim Prozess As System.Diagnostics.Process = System.Diagnostics.Process.Start(LogDateiPfad)
+                Dim Prozess As System.Diagnostics.Process = Standardanwendung.f_Starten(LogDateiPfad)
                 If Prozess IsNot Nothing Then
                     Prozess.WaitForExit()
                 End If
