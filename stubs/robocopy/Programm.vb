@@ -103,7 +103,7 @@ Module Programm
             For Each Art As String In New String() {"LOG", "LOG+", "UNILOG", "UNILOG+"}
                 If f_Hat(Art) Then
                     Dim Zeichensatz As Encoding = If(Art.StartsWith("UNI"), Encoding.Unicode, Encoding.GetEncoding(850))
-                    Protokoll = New StreamWriter(m_Schalter(Art), Art.EndsWith("+"), Zeichensatz)
+                    Protokoll = New StreamWriter(m_Schalter(Art), Art.EndsWith("+"), Zeichensatz) With {.AutoFlush = True}
                     m_Ausgaben.Add(Protokoll)
                 End If
             Next
