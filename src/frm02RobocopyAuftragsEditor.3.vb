@@ -33,6 +33,10 @@ Partial Public Class frm02RobocopyAuftragsEditor
         ' runs if help setup fails.
         s_Hilfe()
         s_Init()
+        ' Mono's TextBox brings a ContextMenu of its own, which hides the placeholder menus.
+        txtZielordner.ContextMenu = Nothing
+        txtBerichtOrdner.ContextMenu = Nothing
+        txtBerichtName.ContextMenu = Nothing
     End Sub
 
     Private Sub s_Hilfe()
