@@ -216,7 +216,10 @@ Public Class frm00Startformular
     End Sub
 
     Private Sub mnuLoeschen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuLoeschen.Click
-        If Not Me.f_AuswahlVorhanden() Then Return
+        If Me.f_AuswahlVorhanden() Then Me.s_AuswahlEntfernen()
+    End Sub
+
+    Private Sub s_AuswahlEntfernen()
         For Each Zeile As ListViewItem In New ArrayList(Me.lvwAuftraege.SelectedItems)
             Zeile.Remove()
         Next
@@ -226,11 +229,7 @@ Public Class frm00Startformular
         If Not Me.f_AuswahlVorhanden() Then Return
         Me.m_Zwischenablage = New Kl_RCAuftragsliste
         Me.m_Zwischenablage.vonListviewSelect(Me.lvwAuftraege)
-        If sender Is Me.mnuAusschneiden Then
-            For Each Zeile As ListViewItem In New ArrayList(Me.lvwAuftraege.SelectedItems)
-                Zeile.Remove()
-            Next
-        End If
+        If sender Is Me.mnuAusschneiden Then Me.s_AuswahlEntfernen()
     End Sub
 
     Private Sub mnuEinfuegen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuEinfuegen.Click

@@ -1,5 +1,6 @@
 Imports YARCGUI
 
+<Collection("Programm")>
 Public Class AuftragslisteTests
 
     Private Shared Function Zeile(ByVal Fenster As frm00Startformular, ByVal Quelle As String, ByVal Markiert As Boolean) As ListViewItem

@@ -1,6 +1,7 @@
 Imports YARCGUI
 Imports YARCGUI.nmsGlobales
 
+<Collection("Programm")>
 Public Class EinstellungenTests
 
     Private Shared ReadOnly m_Einstellungsdatei As String = Path.Combine(Globales.Ordner_Konf, "Einstellungen.YARCGUI")

@@ -2,6 +2,7 @@ Imports System.Text
 Imports YARCGUI
 Imports YARCGUI.nmsLogging
 
+<Collection("Programm")>
 Public Class LaufTests
 
     <Fact>
@@ -91,8 +92,6 @@ Public Class LaufTests
         Assert.Equal(2, Betrachter.MdiChildren.Length)
         Assert.Contains(Betrachter.MdiChildren, Function(Kind) DirectCast(Kind, frm03Protokoll).ETB00.Text.Contains("c.txt"))
         Betrachter.Close()
-        ' Closed here, the window takes its tray icon and balloon tip with it.
-        Fenster.Close()
     End Sub
 
 End Class

@@ -59,3 +59,23 @@ Module Programm
     End Sub
 
 End Module
+
+<CollectionDefinition("Programm")>
+Public Class ProgrammSammlung
+    Implements ICollectionFixture(Of Programmende)
+End Class
+
+''' <summary>
+''' Closes the program's windows after the last test, so that no tray icon is left to Mono's
+''' finalizer, which fails once the X connection is gone.
+''' </summary>
+Public Class Programmende
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Fenster As Form In Application.OpenForms.Cast(Of Form).ToList
+            Fenster.Close()
+        Next
+    End Sub
+
+End Class

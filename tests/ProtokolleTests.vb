@@ -1,6 +1,7 @@
 Imports System.Text
 Imports YARCGUI
 
+<Collection("Programm")>
 Public Class ProtokolleTests
 
     <Fact>

@@ -3,6 +3,7 @@ Imports YARCGUI
 Imports YARCGUI.nmsLogging
 Imports YARCGUI.nmsSteuerelemente
 
+<Collection("Programm")>
 Public Class StartformularTests
 
     <Fact>
