@@ -39,13 +39,14 @@ Partial Public Class frm00Startformular
             Liste.vonListviewChecked(Me.lvwAuftraege)
             For Each Auftrag As KL_RCAuftrag In Liste
                 If Mo_Logfunktionen.ppAbbruch Then Exit For
-                Dim Validiert As klsRCAuftrag_validiert = Me.f_AuftragValidieren(Auftrag, Now)
+                Dim Zeit As Date = Now
+                Dim Validiert As klsRCAuftrag_validiert = Me.f_AuftragValidieren(Auftrag, Zeit)
                 If Validiert Is Nothing Then
                     Fehler += 1
                     Continue For
                 End If
                 Gelaufen += 1
-                If Me.f_RobocopyAusfuehren(Auftrag, Validiert) >= 8 Then Fehler += 1
+                If Me.f_RobocopyAusfuehren(Auftrag, Validiert, Zeit) >= 8 Then Fehler += 1
             Next
         Catch ex As Exception
             Me.s_Fehler(ex)
@@ -120,11 +121,10 @@ Partial Public Class frm00Startformular
     End Function
 
     ''' <summary>
-    ''' Runs robocopy for one job and returns its exit code.
+    ''' Runs robocopy for one job, with the placeholders as at Zeit, and returns its exit code.
     ''' </summary>
-    Private Function f_RobocopyAusfuehren(ByVal Auftrag As KL_RCAuftrag, ByVal Validiert As klsRCAuftrag_validiert) As Integer
-        ' Optionen starts with "Quelle" "Ziel", the target with its placeholders replaced.
-        Dim Ziel As String = Validiert.Optionen.Split(""""c)(3)
+    Private Function f_RobocopyAusfuehren(ByVal Auftrag As KL_RCAuftrag, ByVal Validiert As klsRCAuftrag_validiert, ByVal Zeit As Date) As Integer
+        Dim Ziel As String = Me.f_PlatzhalterErsetzen(Auftrag.Ziel, Auftrag, Zeit)
         If Validiert.GBFQ Then Me.s_Speicherplatz(Auftrag.Quelle, Validiert)
         Dim Info As New ProcessStartInfo(Validiert.RCDateiName, Validiert.Optionen)
         Info.UseShellExecute = False
