@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # ./make.sh test   installs what is missing, builds YARCGUI with its stand-ins, runs the tests
 # ./make.sh start  builds and starts YARCGUI (under Xvfb where there is no display)
+# Both set up a PDF printer where there is no printer.
 set -eo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
@@ -23,15 +24,28 @@ anzeige() {
   fi
 }
 
+# The printer's stand-in: where no default printer is named, a CUPS queue that prints to PDF
+# files (cups-pdf puts them into ~/PDF of the printing user).
+drucker() {
+  lpstat -d 2>/dev/null | grep -q "destination:" && return
+  dpkg -s cups printer-driver-cups-pdf >/dev/null 2>&1 ||
+    { apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q cups printer-driver-cups-pdf; }
+  pgrep -x cupsd >/dev/null || { cupsd; sleep 1; }
+  lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E
+  lpadmin -d PDF
+}
+
 case "$1" in
   test)
     dotnet build tests/YARCGUI.Tests.vbproj -c Release -o build-tests -v q -nologo
     cp -r build/libyarcgui_stubs.so build/robocopy build-tests/
     rm -rf build-tests/Konf build-tests/Logs build-tests/Ausg
+    drucker
     anzeige
     mono build-tests/xunit.console.exe build-tests/YARCGUI.Tests.dll -noappdomain -parallel none | tee build-tests/ausgabe.txt
     ;;
   start)
+    drucker
     anzeige
     exec mono build/YARCGUI.exe
     ;;

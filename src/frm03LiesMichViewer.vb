@@ -559,7 +559,7 @@ Public NotInheritable Class frm03LiesMichViewer
     ''' </summary>
     Private Sub s_Rtb_LinkClicked(ByVal Sender As Object, ByVal Ev As System.Windows.Forms.LinkClickedEventArgs) Handles rtbBeschreibung.LinkClicked
 
-        Process.Start(Ev.LinkText)
+        nmsLogging.Standardanwendung.f_Starten(Ev.LinkText)
 
     End Sub
 

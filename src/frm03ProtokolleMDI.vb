@@ -655,7 +655,11 @@ Public Class frm03ProtokolleMDI
                         PrintDocument1.DocumentName = System.IO.Path.GetFileName(ff.Text)
                         m_Druckparameter.Titel = System.IO.Path.GetFileName(ff.Text)
                         ff = Nothing
+                        ' Mono's preview leaves its own controller on the document: put the
+                        ' document's own back, so that Drucken prints to the printer again.
+                        Dim Steuerung As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
                         PrintPreviewDialog1.ShowDialog()
+                        PrintDocument1.PrintController = Steuerung
                         Exit Do
                     Else
                         If f_SeiteEinrichten() = False Then

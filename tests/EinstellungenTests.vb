@@ -25,6 +25,30 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
+    Public Sub Einstellungen_werden_im_Dialog_gespeichert_und_beim_naechsten_Start_gelesen()
+        Try
+            Dim Fenster As New frm00Startformular
+            Fenster.Show()
+            BeiDialog(Of frm01EinstellungsEditor)(Sub(Editor)
+                                                      DirectCast(Editor.Controls.Find("numLogAlter", True)(0), NumericUpDown).Value = 30
+                                                      DirectCast(Editor.Controls.Find("chkKeineBallontipps", True)(0), CheckBox).Checked = True
+                                                      DirectCast(Editor.Controls.Find("btnSpeichern", True)(0), Button).PerformClick()
+                                                  End Sub)
+            Fenster.mnuEinstellungen.PerformClick()
+            Assert.Contains("Einstellungen gespeichert.", Meldungen(Fenster))
+            Fenster.Close()
+            Using Neu As New frm01EinstellungsEditor
+                Assert.Equal("Einstellungen wiederhergestellt.", Neu.f_Einstellungen_abrufen())
+                Assert.Equal(30D, DirectCast(Neu.Controls.Find("numLogAlter", True)(0), NumericUpDown).Value)
+                Assert.True(Neu.pp_KeineBallontipps)
+                Assert.False(Neu.pp_AutoLauf)
+            End Using
+        Finally
+            File.Delete(m_Einstellungsdatei)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Autorun_laeuft_nach_10_Sekunden_und_beendet_das_Programm_ausser_bei_Abbruch()
         Dim Ordner As String = NeuerOrdner()
         Dim Quelle As String = Path.Combine(Ordner, "quelle")

@@ -42,13 +42,13 @@ Module Programm
     End Function
 
     ''' <summary>
-    ''' Runs Aktion on the message loop while a modal dialog is open, as soon as one is.
+    ''' Runs Aktion on the message loop while a modal dialog of type T is open, as soon as one is.
     ''' </summary>
     Sub BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T))
         Dim Zeitgeber As New Timer With {.Interval = 100}
         AddHandler Zeitgeber.Tick, Sub()
                                        For Each Offen As Form In Application.OpenForms
-                                           If TypeOf Offen Is T AndAlso Offen.Visible Then
+                                           If TypeOf Offen Is T AndAlso Offen.Visible AndAlso Offen.Modal Then
                                                Zeitgeber.Stop()
                                                Aktion(DirectCast(Offen, T))
                                                Return

@@ -1,5 +1,6 @@
 Imports System.Drawing.Printing
 Imports YARCGUI
+Imports YARCGUI.nmsGlobales
 Imports YARCGUI.nmsLogging
 Imports YARCGUI.nmsSteuerelemente
 
@@ -56,6 +57,44 @@ Public Class StartformularTests
             Assert.True(Fund > 0)
             Assert.True(Info.rtbBeschreibung.SelectionFont.Bold)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Info_Link_laesst_das_Programm_weiterlaufen()
+        ' xdg-open hands the link to $BROWSER, here one that does nothing.
+        Environment.SetEnvironmentVariable("BROWSER", "true")
+        Using Info As New frm03LiesMichViewer("YARCGUI")
+            Info.Show()
+            Dim Klick As Reflection.MethodInfo = GetType(RichTextBox).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Klick.Invoke(Info.rtbBeschreibung, New Object() {New LinkClickedEventArgs("http://YARCGUI.ixrafen.example")})
+            Assert.False(Info.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Hilfe_zeigt_Seiten_und_Ordner_mit_index_html()
+        Dim Mit As String = Path.Combine(Globales.Ordner_Hilfe, "mit-" & Guid.NewGuid.ToString("N"))
+        Dim Ohne As String = Path.Combine(Globales.Ordner_Hilfe, "ohne-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Mit)
+        Directory.CreateDirectory(Ohne)
+        File.WriteAllText(Path.Combine(Mit, "index.html"), "<html></html>")
+        File.WriteAllText(Path.Combine(Ohne, "seite.html"), "<html></html>")
+        Dim Knoten As New List(Of String)
+        Try
+            BeiDialog(Of frm03Hilfe)(Sub(Hilfe)
+                                         For Each Eintrag As TreeNode In DirectCast(Hilfe.Controls.Find("hlpBaum", True)(0), TreeView).Nodes
+                                             Knoten.Add(Eintrag.Text)
+                                         Next
+                                         Hilfe.Close()
+                                     End Sub)
+            Hauptfenster().mnuHilfe.PerformClick()
+        Finally
+            Directory.Delete(Mit, True)
+            Directory.Delete(Ohne, True)
+        End Try
+        Assert.Contains("YARCGUI", Knoten)
+        Assert.Contains(Path.GetFileName(Mit), Knoten)
+        Assert.DoesNotContain(Path.GetFileName(Ohne), Knoten)
     End Sub
 
     <Fact>

@@ -1,6 +1,7 @@
 ' Stand-in for one member of Mono's run-time library that fails here: Process.Start(Datei) of a
 ' document throws "Access denied" under Mono instead of opening it in the system's default
-' application. Under Mono, f_Starten hands the file to xdg-open; elsewhere it is Process.Start.
+' application, and of a link it throws "Cannot find the specified file". Under Mono, f_Starten
+' hands the file or link to xdg-open; elsewhere it is Process.Start.
 Namespace nmsLogging
 
     Friend Module Standardanwendung
