@@ -30,7 +30,8 @@ drucker() {
   lpstat -d 2>/dev/null | grep -q "destination:" && return
   dpkg -s cups printer-driver-cups-pdf >/dev/null 2>&1 ||
     { apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q cups printer-driver-cups-pdf; }
-  pgrep -x cupsd >/dev/null || { cupsd; sleep 1; }
+  pgrep -x cupsd >/dev/null || cupsd
+  for i in $(seq 20); do lpstat -r | grep -q "is running" && break; sleep 0.5; done
   lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E
   lpadmin -d PDF
 }
