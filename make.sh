@@ -6,7 +6,7 @@ set -eo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 
-pakete="mono-complete xvfb x11-utils xdg-utils mousepad gcc"
+pakete="mono-complete xvfb x11-utils xdg-utils mousepad gcc cups printer-driver-cups-pdf"
 fehlt=$(for p in $pakete; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$fehlt" ]; then
   apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q $fehlt
@@ -28,8 +28,6 @@ anzeige() {
 # files (cups-pdf puts them into ~/PDF of the printing user).
 drucker() {
   lpstat -d 2>/dev/null | grep -q "destination:" && return
-  dpkg -s cups printer-driver-cups-pdf >/dev/null 2>&1 ||
-    { apt-get update -q && DEBIAN_FRONTEND=noninteractive apt-get install -y -q cups printer-driver-cups-pdf; }
   pgrep -x cupsd >/dev/null || cupsd
   for i in $(seq 20); do lpstat -r | grep -q "is running" && break; sleep 0.5; done
   lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E
