@@ -40,10 +40,16 @@ Public Class ProtokolleTests
             Dim Eigene As PrintController = Betrachter.PrintDocument1.PrintController
             Dim Seiten As Integer = 0
             AddHandler Betrachter.PrintDocument1.PrintPage, Sub() Seiten += 1
-            ' First the page setup, then the preview, which builds its pages when it is drawn.
+            ' First the page setup, then the preview, which builds its pages when it is drawn:
+            ' messages are pumped until it has, for at most ten seconds.
             BeiDialog(Of Form)(Sub(Seite)
                                    BeiDialog(Of PrintPreviewDialog)(Sub(Vorschau)
-                                                                        Vorschau.Refresh()
+                                                                        Dim Bis As Date = Date.Now.AddSeconds(10)
+                                                                        Do While Seiten < 2 AndAlso Date.Now < Bis
+                                                                            Vorschau.Refresh()
+                                                                            Application.DoEvents()
+                                                                            Threading.Thread.Sleep(50)
+                                                                        Loop
                                                                         Vorschau.Close()
                                                                     End Sub)
                                    Seite.AcceptButton.PerformClick()
