@@ -16,14 +16,6 @@ Public Class EinstellungenTests
         End Using
     End Sub
 
-    Private Shared Sub Warten(ByVal Bis As Func(Of Boolean), ByVal Sekunden As Integer)
-        Dim Ende As Date = Now.AddSeconds(Sekunden)
-        Do Until Bis() OrElse Now > Ende
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub Einstellungen_werden_im_Dialog_gespeichert_und_beim_naechsten_Start_gelesen()
         Try

@@ -42,6 +42,17 @@ Module Programm
     End Function
 
     ''' <summary>
+    ''' Pumps messages until Bis holds, for at most Sekunden.
+    ''' </summary>
+    Sub Warten(ByVal Bis As Func(Of Boolean), ByVal Sekunden As Integer)
+        Dim Ende As Date = Now.AddSeconds(Sekunden)
+        Do Until Bis() OrElse Now > Ende
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>
     ''' Runs Aktion on the message loop while a modal dialog of type T is open, as soon as one is.
     ''' </summary>
     Sub BeiDialog(Of T As Form)(ByVal Aktion As Action(Of T))

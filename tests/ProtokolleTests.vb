@@ -44,12 +44,7 @@ Public Class ProtokolleTests
             ' messages are pumped until it has, for at most ten seconds.
             BeiDialog(Of Form)(Sub(Seite)
                                    BeiDialog(Of PrintPreviewDialog)(Sub(Vorschau)
-                                                                        Dim Bis As Date = Date.Now.AddSeconds(10)
-                                                                        Do While Seiten < 2 AndAlso Date.Now < Bis
-                                                                            Vorschau.Refresh()
-                                                                            Application.DoEvents()
-                                                                            Threading.Thread.Sleep(50)
-                                                                        Loop
+                                                                        Warten(Function() Seiten > 1, 10)
                                                                         Vorschau.Close()
                                                                     End Sub)
                                    Seite.AcceptButton.PerformClick()
