@@ -58,7 +58,9 @@ Partial Public Class frm00Startformular
         If Not Me.m_Einstellungen.pp_KeineBallontipps Then
             Me.nicTaskleiste.ShowBalloonTip(10000, Globales.ProduktBezeichnung, Ergebnis, If(Fehler > 0, ToolTipIcon.Warning, ToolTipIcon.Info))
         End If
-        If Me.mnuHerunterfahren.Checked Then Call New klsHerunterfahren().s_Herunterfahren(False)
+        If Me.mnuHerunterfahren.Checked AndAlso Not New klsHerunterfahren().f_Herunterfahren(False) Then
+            Me.ppLogZeilen(Mo_Logfunktionen.ppFehlerzeilen) = 2
+        End If
         Me.m_Laeuft = False
         Me.mnuStarten.Enabled = True
         Me.mnuAbbrechen.Enabled = False

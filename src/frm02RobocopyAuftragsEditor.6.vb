@@ -694,6 +694,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
         Dim t_Path As String
         Dim t_FN As String
         Dim t_Ext As String
+        Dim t_Laenge As Integer = -1
 
         Try
 
@@ -761,6 +762,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
                                     radUniLogOverwrite.Checked
                         ' Only one log switch is written. If several of these options were
                         ' checked, the first in the order LOG+, LOG, UNILOG+, UNILOG wins.
+                        t_Laenge = .Length
                         Select Case True
                             Case radLogAppend.Checked
                                 .Append(" /LOG+:""")
@@ -773,7 +775,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
                         End Select ' radLogOverwrite.Checked
 
                         t_Path = txtBerichtOrdner.Text
-                        t_FN = String.Empty
+                        t_FN = "%AuftragsID%"
                         t_Ext = String.Empty
                         If Not String.IsNullOrEmpty(txtBerichtName.Text) Then
                             t_FN = IO.Path.GetFileNameWithoutExtension(txtBerichtName.Text)
@@ -781,7 +783,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
                         End If ' Not String.IsNullOrEmpty(txtBerichtName.Text)
 
                         ' A name without an extension gets .txt. An empty name field therefore
-                        ' yields a file called just .txt in the log folder.
+                        ' yields the default name %AuftragsID%.txt in the log folder.
                         If String.IsNullOrEmpty(t_Ext) Then
                             t_Ext = ".txt"
                         End If ' String.IsNullOrEmpty(t_Ext)
@@ -795,8 +797,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
 
                         ' The opening quote was appended together with the switch, so this closing
                         ' quote must follow the path. If a path method throws on characters that
-                        ' are invalid in a path, the catch runs before this line and the command
-                        ' line ends with an unclosed quote.
+                        ' are invalid in a path, the catch cuts the switch off again.
                         .Append(ChrW(34))   '"
                 End Select ' radLogOverwrite.Checked
 
@@ -804,7 +805,9 @@ Partial Public Class frm02RobocopyAuftragsEditor
 
         Catch ex As Exception
             ' The exception is logged and not rethrown. s_Erzeugung goes on with the next group,
-            ' so the switches already appended stay and the rest of this group is lost.
+            ' so the switches already appended stay and the rest of this group is lost. An
+            ' unfinished log switch is removed.
+            If t_Laenge >= 0 Then m_SB.Length = t_Laenge
             Mo_Logfunktionen.s_EX(ex)
             frm00Startformular.ppLogZeilen(ppFehlerzeilen) = 2
         End Try

@@ -15,10 +15,10 @@ Partial Public Class frm02RobocopyAuftragsEditor
             '-- Vorbereiten 
             Dim lstrStartordnerText As String = Me.txtQuellordner.Text
             ' Dots are trimmed before backslashes so that a "\." suffix added by
-            ' s_QuellordnerAnpassen is fully removed. "D:\." becomes "D:\" and then "D:". Trim
-            ' works on both ends, so leading dots and backslashes are removed as well.
-            lstrStartordnerText = lstrStartordnerText.Trim("."c)
-            lstrStartordnerText = lstrStartordnerText.Trim("\"c)
+            ' s_QuellordnerAnpassen is fully removed. "D:\." becomes "D:\" and then "D:". Only the
+            ' end is trimmed, so the leading backslashes of a share such as "\\Server\Freigabe" stay.
+            lstrStartordnerText = lstrStartordnerText.TrimEnd("."c)
+            lstrStartordnerText = lstrStartordnerText.TrimEnd("\"c)
 
             '-- Dialog konfigurieren 
             Using lfbdSucheStart As New FolderBrowserDialog
@@ -109,9 +109,9 @@ Partial Public Class frm02RobocopyAuftragsEditor
             '-- Vorbereiten 
             Dim lstrStartordnerText As String = Me.txtZielordner.Text
             ' Dots first, then backslashes, so a "\." suffix from s_ZielordnerAnpassen is removed
-            ' before the existence check.
-            lstrStartordnerText = lstrStartordnerText.Trim("."c)
-            lstrStartordnerText = lstrStartordnerText.Trim("\"c)
+            ' before the existence check. Only the end is trimmed, so a share keeps its "\\".
+            lstrStartordnerText = lstrStartordnerText.TrimEnd("."c)
+            lstrStartordnerText = lstrStartordnerText.TrimEnd("\"c)
 
             '-- Dialog konfigurieren 
             Using lfbdSucheStart As New FolderBrowserDialog

@@ -481,9 +481,8 @@ Public NotInheritable Class frm03LiesMichViewer
         ' Half the working-area width, rounded by CInt (banker's rounding). For example, 1920
         ' gives 960. MinimumSize of 800 x 600 still applies, so 1280 gives 800, not 640.
         Me.Width = CInt(My.Computer.Screen.WorkingArea.Width / 2)
-        ' Centres an 800-pixel-wide form, whatever Width was just set to. For example, 1920 gives
-        ' 560.
-        Me.Left = CInt((My.Computer.Screen.WorkingArea.Width - 800) / 2)
+        ' Centres the form at the width just set. For example, 1920 gives 480.
+        Me.Left = CInt((My.Computer.Screen.WorkingArea.Width - Me.Width) / 2)
         ' Starts 22 pixels below the working-area top and is 22 pixels shorter than it. The bottom
         ' edge therefore lines up with the bottom of the working area.
         Me.Top = My.Computer.Screen.WorkingArea.Top + 22

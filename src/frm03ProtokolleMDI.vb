@@ -576,7 +576,7 @@ Public Class frm03ProtokolleMDI
 
                 ' Start one character after the current selection so the hit already selected is
                 ' skipped. Find selects the new hit, so the next F3 continues from there.
-                Dim SuchErgbnis As Integer = .Find(tscmbSuchbegriff.Text, StP + 1, rtbFO)
+                Dim SuchErgbnis As Integer = .Find(tscmbSuchbegriff.Text, Math.Min(StP + 1, .TextLength), rtbFO)
 
                 If SuchErgbnis < 0 Then
                     ' If nothing is found forward, search again from the start up to StP plus the
@@ -779,6 +779,7 @@ Public Class frm03ProtokolleMDI
 
 
         ' Footer font is the log view's font, two units smaller, with the size taken as pixels.
+        If m_Druckparameter.FussSchriftart IsNot Nothing Then m_Druckparameter.FussSchriftart.Dispose()
         m_Druckparameter.FussSchriftart = New Font(m_AktivesKind.ETB00.Font.Name, m_AktivesKind.ETB00.Font.Size - 2, m_AktivesKind.ETB00.Font.Style, GraphicsUnit.Pixel)
 
 

@@ -78,7 +78,7 @@ Public Class klsHerunterfahren
     Private Declare Function f_ProzessTokenOeffnen Lib "advapi32" Alias "OpenProcessToken" _
         (ByVal ProcessHandle As IntPtr, _
          ByVal DesiredAccess As Integer, _
-         ByRef TokenHandle As Integer) As Integer
+         ByRef TokenHandle As IntPtr) As Integer
 
     Private Declare Function f_PrivilegErmitteln Lib "advapi32" Alias "LookupPrivilegeValueA" _
         (ByVal lpSystemName As String, _
@@ -94,7 +94,7 @@ Public Class klsHerunterfahren
     End Structure
 
     Private Declare Function f_PrivilegJustieren Lib "advapi32" Alias "AdjustTokenPrivileges" _
-        (ByVal TokenHandle As Integer, _
+        (ByVal TokenHandle As IntPtr, _
          ByVal DisableAllPrivileges As Boolean, _
          ByRef NewState As TOKEN_PRIVILEGES, _
          ByVal BufferLength As Integer, _
@@ -111,6 +111,9 @@ Public Class klsHerunterfahren
         Dim Attributes As Integer
     End Structure
 
+    Private Declare Function f_HandleSchliessen Lib "kernel32.dll" Alias "CloseHandle" _
+        (ByVal hObject As IntPtr) As Integer
+
     Declare Function f_SchlafenErlaubt Lib "Powrprof" Alias "IsPwrSuspendAllowed" () As Boolean
     'In VB6 as Long. In C++ a BOOL macro.
 
@@ -124,7 +127,7 @@ Public Class klsHerunterfahren
         'Dieser Aufruf von ExitWindowsEx() schlägt auf NT-artigen Betriebssystem fehl 
         'wenn der Prozess keine Rechte hat System-Neustart zu verursachen:
 
-        Dim TokenHandle As Integer
+        Dim TokenHandle As IntPtr = IntPtr.Zero
         Dim ReturnLength As Integer
 
         ' PrevTokenPriv receives the former state. Its size, taken with Len, is passed as
@@ -133,22 +136,22 @@ Public Class klsHerunterfahren
         Dim TokenPriv As TOKEN_PRIVILEGES
         Dim TheLuid As LUID
 
-        ' The API calls report failure through return values, not exceptions. Only managed errors
-        ' reach the Catch.
+        ' The API calls report failure through return values, not exceptions. A zero return is
+        ' turned into a Win32Exception with the API's error code, so the Catch reports it.
         Try
             ' The token is opened with TOKEN_ADJUST_PRIVILEGES (&H20) and TOKEN_QUERY (&H8), the
             ' rights AdjustTokenPrivileges needs.
             Dim ProcessHandle As IntPtr = Process.GetCurrentProcess.Handle
 
             'Den Prozess Token des aktuellen Prozesses anfordern.
-            f_ProzessTokenOeffnen(ProcessHandle, _
+            If f_ProzessTokenOeffnen(ProcessHandle, _
                  &H20 Or &H8, _
-                 TokenHandle)
+                 TokenHandle) = 0 Then Throw New System.ComponentModel.Win32Exception()
 
             'Den privaten Bezeichner (UID) für das Herunterfahr-Privileg erfragen:
-            f_PrivilegErmitteln("", _
+            If f_PrivilegErmitteln("", _
                  "SeShutdownPrivilege", _
-                 TheLuid)
+                 TheLuid) = 0 Then Throw New System.ComponentModel.Win32Exception()
 
             ' One privilege entry. Attributes 2 is SE_PRIVILEGE_ENABLED.
             TokenPriv.PrivilegeCount = 1
@@ -156,21 +159,24 @@ Public Class klsHerunterfahren
             TokenPriv.Attributes = 2
 
             'Privileg für unseren Threads-Sicherheitstoken aktivieren:
-            f_PrivilegJustieren(TokenHandle, _
+            If f_PrivilegJustieren(TokenHandle, _
                  False, _
                  TokenPriv, _
                  Len(PrevTokenPriv), _
                  PrevTokenPriv, _
-                 ReturnLength)
+                 ReturnLength) = 0 Then Throw New System.ComponentModel.Win32Exception()
         Catch ex As Exception
             nmsLogging.Mo_Logfunktionen.s_EX(ex)
+        Finally
+            If TokenHandle <> IntPtr.Zero Then f_HandleSchliessen(TokenHandle)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Always powers off. Zwang adds FORCE, so running programs are ended without asking.
+    ''' Always powers off. Zwang adds FORCE, so running programs are ended without asking. Returns
+    ''' False, with the error in Mo_Logfunktionen.ppFehlerzeilen, when the shutdown was refused.
     ''' </summary>
-    Sub s_Herunterfahren(ByVal Zwang As Boolean)
+    Function f_Herunterfahren(ByVal Zwang As Boolean) As Boolean
         Try
             'Den Threads-Sicherheitstoken für die Sache anpassen:
             s_AdjustToken()
@@ -188,12 +194,14 @@ Public Class klsHerunterfahren
 
             ' Logged before the call, because the process may end once shutdown starts.
             nmsLogging.Mo_Logfunktionen.s_ZeileSchreiben(msgString)
-            ' ExitWindowsEx only starts the shutdown and returns at once.
-            f_WindowsEnde(uFlags, SHTDN_REASON_Std)
+            ' ExitWindowsEx only starts the shutdown and returns at once, with zero when it refuses.
+            If f_WindowsEnde(uFlags, SHTDN_REASON_Std) = 0 Then Throw New System.ComponentModel.Win32Exception()
+            Return True
         Catch ex As Exception
             nmsLogging.Mo_Logfunktionen.s_EX(ex)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Declare Function f_WindowsEnde Lib "user32.dll" Alias "ExitWindowsEx" _
         (ByVal uFlags As Integer, _

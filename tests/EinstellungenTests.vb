@@ -108,8 +108,12 @@ Public Class EinstellungenTests
         Assert.False(File.Exists(Spur))
         Fenster.mnuHerunterfahren.Checked = True
         Fenster.s_AuftraegeStarten()
-        Fenster.Close()
         Assert.Equal("ExitWindowsEx uFlags=0x8 dwReason=0xABBAABBA", File.ReadAllText(Spur).Trim)
+        ' A refused shutdown (the stand-in cannot write its trace) ends the run with an error line.
+        Environment.SetEnvironmentVariable("YARCGUI_HERUNTERFAHREN_SPUR", Path.Combine(Spur, "fehlt.txt"))
+        Fenster.s_AuftraegeStarten()
+        Assert.Equal("Fehler", Fenster.lvwLog.Items(Fenster.lvwLog.Items.Count - 1).SubItems(1).Text)
+        Fenster.Close()
     End Sub
 
     <Fact>

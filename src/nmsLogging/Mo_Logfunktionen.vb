@@ -53,8 +53,7 @@ Public Module Mo_Logfunktionen
     ' Bereinigungsergebnis
     Private m_Dateien_geloescht As Integer = 0
     ''' <summary>
-    ''' These counters are never reset here. A second call of s_alte_LogDateien_loeschen adds to the
-    ''' totals of the earlier call.
+    ''' s_alte_LogDateien_loeschen sets these counters back to 0 at each call.
     ''' </summary>
     Private m_leere_Ordner_geloescht As Integer = 0
     Private m_Dateien_gesamt As Integer = 0
@@ -347,6 +346,9 @@ Public Module Mo_Logfunktionen
         Try
             ' Alter in Tagen auf Minuten umrechnen
             m_Alter_in_Minuten = Alter_in_Tagen * 24 * 60
+            m_Dateien_geloescht = 0
+            m_leere_Ordner_geloescht = 0
+            m_Dateien_gesamt = 0
             ' rekursiv die Ordner durchwandern und Logdateien löschen
             s_rekursiv_loeschen(Globales.Ordner_Logs)
             ' Rückgabewert zusammenstellen ...

@@ -1,10 +1,14 @@
 /*
  * Stand-in for the Windows API that YARCGUI declares (kernel32, advapi32, user32), for Mono on
  * Linux; src/App.config maps those DLLs here with dllmap.
- * GetDiskFreeSpaceEx answers from statvfs. The shut-down calls never power the machine off: they
- * report success, and ExitWindowsEx appends the request (flags and reason) to a trace file,
- * $YARCGUI_HERUNTERFAHREN_SPUR or else /tmp/YARCGUI-Herunterfahren.txt.
+ * GetDiskFreeSpaceEx answers from statvfs. The shut-down calls never power the machine off:
+ * OpenProcessToken hands out one pointer-sized token handle, AdjustTokenPrivileges and CloseHandle
+ * accept only that handle, and ExitWindowsEx, once the privilege is enabled, appends the request
+ * (flags and reason) to a trace file, $YARCGUI_HERUNTERFAHREN_SPUR or else
+ * /tmp/YARCGUI-Herunterfahren.txt. A refusal returns 0 with the Windows error code in errno, where
+ * Mono's Marshal.GetLastWin32Error reads it.
  */
+#include <errno.h>
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -21,9 +25,13 @@ int GetDiskFreeSpaceEx(const char *laufwerk, uint64_t *verfuegbar, uint64_t *ges
     return 1;
 }
 
-int OpenProcessToken(void *prozess, int zugriff, int *token)
+/* Bits above the lowest 32 are set, so a handle cut to 32 bits is not accepted. */
+static void *const token_handle = (void *)(uintptr_t)0x000012340000ABCDULL;
+static int recht_aktiviert = 0;
+
+int OpenProcessToken(void *prozess, int zugriff, void **token)
 {
-    *token = 1;
+    *token = token_handle;
     return 1;
 }
 
@@ -34,14 +42,33 @@ int LookupPrivilegeValueA(const char *system, const char *name, int32_t *luid)
     return 1;
 }
 
-int AdjustTokenPrivileges(int token, int alleAus, void *neu, int laenge, void *vorher, int *rueckLaenge)
+int AdjustTokenPrivileges(void *token, int alleAus, void *neu, int laenge, void *vorher, int *rueckLaenge)
 {
+    if (token != token_handle) {
+        errno = 6; /* ERROR_INVALID_HANDLE */
+        return 0;
+    }
+    recht_aktiviert = 1;
+    errno = 0;
+    return 1;
+}
+
+int CloseHandle(void *handle)
+{
+    if (handle != token_handle) {
+        errno = 6; /* ERROR_INVALID_HANDLE */
+        return 0;
+    }
     return 1;
 }
 
 int ExitWindowsEx(unsigned int flags, unsigned int grund)
 {
     const char *datei = getenv("YARCGUI_HERUNTERFAHREN_SPUR");
+    if (!recht_aktiviert) {
+        errno = 1314; /* ERROR_PRIVILEGE_NOT_HELD */
+        return 0;
+    }
     FILE *f = fopen(datei ? datei : "/tmp/YARCGUI-Herunterfahren.txt", "a");
     if (f == NULL)
         return 0;
