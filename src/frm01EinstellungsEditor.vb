@@ -167,7 +167,7 @@ Public Class frm01EinstellungsEditor
             Mo_Logfunktionen.s_EX(EX)
         End Try
     End Sub
-    Private Sub frmEinstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm01EinstellungsEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.s_txtAutoLauf_Text_setzen()
     End Sub
     Private Sub s_txtAutoLauf_Text_setzen()

@@ -16,7 +16,7 @@ Public Class frm02EinzeilenEditor
         Me.Close()
     End Sub
 
-    Private Sub frmDateiEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm02EinzeilenEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set pp_Dateiname before showing; Load copies it in once and skips empty values.
         If Not String.IsNullOrEmpty(m_Dateiname) Then
             txtName.Text = m_Dateiname

@@ -28,7 +28,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
 
     ' *** Sub ***
 
-    Private Sub frmRCAufgabe_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm02RobocopyAuftragsEditor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Help texts are set up before s_Init. s_Hilfe catches its own exceptions, so s_Init still
         ' runs if help setup fails.
         s_Hilfe()

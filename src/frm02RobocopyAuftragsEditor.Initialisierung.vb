@@ -684,7 +684,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
         End If
     End Sub
     '###################################################################
-    Private Sub btnBefOptErgebnis_Click(sender As Object, e As EventArgs) Handles btnBefOptErz.Click
+    Private Sub btnBefOptErz_Click(sender As Object, e As EventArgs) Handles btnBefOptErz.Click
         '## Anzeige von SB
         Call Me.s_Erzeugung()
     End Sub

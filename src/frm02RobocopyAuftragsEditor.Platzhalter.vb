@@ -103,7 +103,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             s_EX(ex) : End Try
     End Sub
 
-    Private Sub cms02PlatzhalterDatei_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cms02POS.Click, _
+    Private Sub cms02PlatzhalterZiel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cms02POS.Click, _
         cms02Quelle.Click, cms02JJJJ.Click, cms02JJ.Click, cms02MM.Click, cms02TT.Click, cms02hh.Click, cms02nn.Click, _
        cms02ss.Click, cms02KW.Click, cms02TDJ.Click, cms02AuftragsID.Click
 

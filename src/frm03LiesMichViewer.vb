@@ -425,7 +425,7 @@ Public NotInheritable Class frm03LiesMichViewer
 
     End Sub
 
-    Private Sub frmRM_About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frm03LiesMichViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         LabelProductName.Text = "Produkt: " & My.Application.Info.ProductName & " (" & My.Application.Info.Description & ")"
         ' Shows only build and revision, the same pair used in the change history headings, e.g.

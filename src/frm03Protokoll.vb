@@ -23,7 +23,7 @@ Public Class frm03Protokoll
 
     End Sub
 
-    Private Sub frm01Kind_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm03Protokoll_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call Me.s_DateiLaden()
 
@@ -93,7 +93,7 @@ Public Class frm03Protokoll
 
     End Sub
 
-    Private Sub frm03Protokoll_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frm03Protokoll_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' This reports ppIDX so the parent knows which window is closing. It only works as an MDI
         ' child of frm03ProtokolleMDI; otherwise the cast or the assignment throws.
