@@ -493,7 +493,7 @@ Public NotInheritable Class frm03LiesMichViewer
             ' Callers switch detection back on before assigning text. Only text set while it is on
             ' gets links.
             .DetectUrls = False
-            Dim lfn_Font As New Font("Microsoft Sans", 8.25!, FontStyle.Regular)
+            Dim lfn_Font As New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular)
             .Font = lfn_Font
         End With
 
