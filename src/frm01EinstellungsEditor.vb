@@ -75,7 +75,7 @@ Public Class frm01EinstellungsEditor
             ' Clamp to the control's Maximum of 365. Setting a Value above Maximum throws
             ' ArgumentOutOfRangeException.
             If Me.m_Einstellungen.LogAlter > 365 Then Me.m_Einstellungen.LogAlter = 365
-            Me.numLogAlter.Value = Convert.ToDecimal(Me.m_Einstellungen.LogAlter)
+            Me.numLogAlter.Value = Me.m_Einstellungen.LogAlter
             Me.chkKeinKonsolenfenster.Checked = Me.m_Einstellungen.KeinKonsolenfenster
             Me.chkTaskleistensymbolstart.Checked = Me.m_Einstellungen.Taskleistensymbolstart
             Me.chkKeineBallontipps.Checked = Me.m_Einstellungen.KeineBallontipps

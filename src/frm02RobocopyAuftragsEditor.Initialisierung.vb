@@ -57,7 +57,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
                     ' The new ID is written into m_RCAuftrag itself during loading, so it stays
                     ' there even if the dialog is then cancelled.
                     .AuftragsID = NewGuid.ToString
-                    Me.lblAuftragsID.Text = "AuftragsID: " & .AuftragsID.ToString
+                    Me.lblAuftragsID.Text = "AuftragsID: " & .AuftragsID
                 End With
             Else
                 ' The label prefix "AuftragsID: " is exactly 12 characters. OK_Button_Click strips

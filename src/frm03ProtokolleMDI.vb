@@ -836,7 +836,7 @@ Public Class frm03ProtokolleMDI
         ' Place the footer one font height above the bottom margin so it stays inside the margin
         ' bounds.
         m_Druckparameter.FussYKoordinate = ev.MarginBounds.Bottom -
-          (System.Convert.ToSingle(m_Druckparameter.FussSchriftart.Height))
+          m_Druckparameter.FussSchriftart.Height
 
         ev.Graphics.DrawString(m_Druckparameter.FussText, m_Druckparameter.FussSchriftart, Brushes.Black, ev.MarginBounds.Left, m_Druckparameter.FussYKoordinate)
 

@@ -12,7 +12,7 @@ Namespace nmsLogging
 Public Module Mo_Logfunktionen
 
     ' Konstanten
-    Private Const m_c0 As Char = CChar("0"c)
+    Private Const m_c0 As Char = "0"c
 
     ' Logdatei für die Logausgabe
     Private m_LogDatei As String = f_NeuerLogdateiname()

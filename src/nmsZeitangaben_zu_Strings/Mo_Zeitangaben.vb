@@ -8,7 +8,7 @@ Namespace nmsZeitangaben_zu_Strings
 Public Module Mo_Zeitangaben
 
     ' Konstanten
-    Private m_c0 As Char = CChar("0"c)
+    Private m_c0 As Char = "0"c
 
 #Region "Functions"
 
