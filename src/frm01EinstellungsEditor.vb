@@ -74,7 +74,7 @@ Public Class frm01EinstellungsEditor
             End Using
             ' Clamp to the control's Maximum of 365. Setting a Value above Maximum throws
             ' ArgumentOutOfRangeException.
-            If Me.m_Einstellungen.LogAlter > 365 Then Me.m_Einstellungen.LogAlter = 365
+            If Me.m_Einstellungen.LogAlter > Me.numLogAlter.Maximum Then Me.m_Einstellungen.LogAlter = Me.numLogAlter.Maximum
             Me.numLogAlter.Value = Me.m_Einstellungen.LogAlter
             Me.chkKeinKonsolenfenster.Checked = Me.m_Einstellungen.KeinKonsolenfenster
             Me.chkTaskleistensymbolstart.Checked = Me.m_Einstellungen.Taskleistensymbolstart
