@@ -690,7 +690,6 @@ Partial Public Class frm02RobocopyAuftragsEditor
     End Sub
     '###################################################################
     Private Function f_AngabenValidierung() As Boolean
-        Dim blnRückgabe As Boolean
         Dim blnRCV As Boolean
         Dim blnValidierung As Boolean
 
@@ -713,15 +712,14 @@ Partial Public Class frm02RobocopyAuftragsEditor
                 Case Else
                     blnValidierung = True
             End Select
-            blnRückgabe = blnValidierung
         Catch ex As Exception
             s_EX(ex)
             My.Forms.frm00Startformular.ppLogZeilen(ppFehlerzeilen) = 2
             ' Any exception during the check counts as invalid, so the dialog stays open.
-            blnRückgabe = False
+            blnValidierung = False
         End Try
 
-        Return blnRückgabe
+        Return blnValidierung
     End Function
     '###################################################################
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click

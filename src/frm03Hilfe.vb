@@ -103,9 +103,7 @@ Public Class frm03Hilfe
         End If
 
         ' Uri accepts only an absolute path here, so Ordner_Hilfe must be absolute or this throws.
-        Dim uriHelpfile As New Uri(strPath)
-
-        hlpBrowser.Url = uriHelpfile
+        hlpBrowser.Url = New Uri(strPath)
 
     End Sub
 

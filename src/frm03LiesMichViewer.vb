@@ -493,8 +493,7 @@ Public NotInheritable Class frm03LiesMichViewer
             ' Callers switch detection back on before assigning text. Only text set while it is on
             ' gets links.
             .DetectUrls = False
-            Dim lfn_Font As New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular)
-            .Font = lfn_Font
+            .Font = New Font("Microsoft Sans Serif", 8.25!, FontStyle.Regular)
         End With
 
     End Sub
@@ -537,9 +536,7 @@ Public NotInheritable Class frm03LiesMichViewer
 
             Dim lfn_Font As New Font(.Font, FontStyle.Underline)
 
-            Dim lin_I As Integer = 0
             Do Until .Find(Str, .SelectionStart + 1, RichTextBoxFinds.None) <= 0
-                lin_I += 1
                 .SelectionFont = lfn_Font
             Loop
 

@@ -231,8 +231,7 @@ Public Class frm03ProtokolleMDI
                 My.Computer.FileSystem.SpecialDirectories.MyDocuments
             .Filter = "Alle Dateien (*.*)|*.*"
             If .ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                Dim newPath As String = .FileName
-                s_SpeichernUnter(newPath)
+                s_SpeichernUnter(.FileName)
             End If
         End With
 
@@ -651,10 +650,8 @@ Public Class frm03ProtokolleMDI
                 Do
 
                     If m_DruckSeiteEingerichtet = True Then
-                        Dim ff As frm03Protokoll = m_AktivesKind
-                        PrintDocument1.DocumentName = System.IO.Path.GetFileName(ff.Text)
-                        m_Druckparameter.Titel = System.IO.Path.GetFileName(ff.Text)
-                        ff = Nothing
+                        PrintDocument1.DocumentName = System.IO.Path.GetFileName(m_AktivesKind.Text)
+                        m_Druckparameter.Titel = System.IO.Path.GetFileName(m_AktivesKind.Text)
                         ' Mono's preview leaves its own controller on the document: put the
                         ' document's own back, so that Drucken prints to the printer again.
                         Dim Steuerung As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
@@ -688,10 +685,8 @@ Public Class frm03ProtokolleMDI
                 Do
 
                     If m_DruckSeiteEingerichtet = True Then
-                        Dim ff As frm03Protokoll = m_AktivesKind
-                        PrintDocument1.DocumentName = System.IO.Path.GetFileName(ff.Text)
-                        m_Druckparameter.Titel = System.IO.Path.GetFileName(ff.Text)
-                        ff = Nothing
+                        PrintDocument1.DocumentName = System.IO.Path.GetFileName(m_AktivesKind.Text)
+                        m_Druckparameter.Titel = System.IO.Path.GetFileName(m_AktivesKind.Text)
                         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                             Dim h As Integer = My.Computer.Screen.WorkingArea.Height
                             ' Same preview sizing as in f_SeiteEinrichten, recomputed from the

@@ -128,9 +128,7 @@ Public Module Mo_Logfunktionen
         ' two starts in the same second get the same name and append to one file. On failure
         ' Nothing is returned, and later writes then fail inside their own Catch.
         Try
-            ' Rückgabewert vorbelegen 
-            Dim _NeuerLogdateiname As String = Path.Combine(Globales.Ordner_Logs, "YARCGUI" & f_JJMMTThhmmss(Now) & ".txt")
-            Return _NeuerLogdateiname
+            Return Path.Combine(Globales.Ordner_Logs, "YARCGUI" & f_JJMMTThhmmss(Now) & ".txt")
         Catch ex As System.Exception
             Dim SB As New System.Text.StringBuilder
             With SB
@@ -477,12 +475,9 @@ Public Module Mo_Logfunktionen
         ' only when DeleteFile returns without an exception. With OnlyErrorDialogs the shell may
         ' show its own error dialog first.
         Try
-            ' zunächst einmal unlöschbar vorbelegen
-            Dim _LoeschErfolg As Boolean = False
             ' Datei in Papierkorb verschieben
             My.Computer.FileSystem.DeleteFile(Datei, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
-            _LoeschErfolg = True
-            Return _LoeschErfolg
+            Return True
         Catch ex As System.Exception
             Dim SB As New System.Text.StringBuilder
             With SB
@@ -516,12 +511,9 @@ Public Module Mo_Logfunktionen
         ' Same scheme as f_Datei_loeschen, applied to a folder. It is called only for folders
         ' found empty after cleaning.
         Try
-            ' zunächst einmal unlöschbar vorbelegen
-            Dim _LoeschErfolg As Boolean = False
             ' Ordner in Papierkorb verschieben
             My.Computer.FileSystem.DeleteDirectory(Ordner, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
-            _LoeschErfolg = True
-            Return _LoeschErfolg
+            Return True
         Catch ex As System.Exception
             Dim SB As New System.Text.StringBuilder
             With SB
