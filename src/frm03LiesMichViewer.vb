@@ -4,7 +4,7 @@ Option Strict On
 
 Imports System.IO
 Imports System.Text
-Imports ysd = YARCGUI.nmsGlobales.Globales
+Imports YARCGUI.nmsGlobales
 
 ''' <summary>
 ''' Shows product details from the assembly info and fills the text box with either the readme or
@@ -17,14 +17,14 @@ Public NotInheritable Class frm03LiesMichViewer
     ''' <summary>
     ''' Builds the change history, newest entry first. Each entry starts with a six-digit date and a
     ''' build.revision pair, and a blank line separates entries. The top entry takes its number from
-    ''' ysd.ProduktVersion instead of a fixed one.
+    ''' Globales.ProduktVersion instead of a fixed one.
     ''' </summary>
     Private Function f_Versionshinweise() As StringBuilder
 
         Dim lsb_Ergebnis As New StringBuilder
 
         With lsb_Ergebnis
-            .AppendLine("101113 " & ysd.ProduktVersion & ":")
+            .AppendLine("101113 " & Globales.ProduktVersion & ":")
             .AppendLine("  - Hilfe aktualisiert.")
             .AppendLine("  - ""zum Abschluß herunterfahren"" implementiert.")
             .AppendLine("  - Quell- und Zielordnerangaben robocopygerecht anpassen.")
@@ -454,9 +454,9 @@ Public NotInheritable Class frm03LiesMichViewer
             .AppendLine(String.Empty)
             .Append(f_LiesMich())
         End With
-        ' Overwrites LiesMich.txt in ysd.Ordner on every load (append is False). The file holds
+        ' Overwrites LiesMich.txt in Globales.Ordner on every load (append is False). The file holds
         ' the readme only, not the change history.
-        My.Computer.FileSystem.WriteAllText(Path.Combine(ysd.Ordner, "LiesMich.txt"), lsb_LiesMich.ToString, False)
+        My.Computer.FileSystem.WriteAllText(Path.Combine(Globales.Ordner, "LiesMich.txt"), lsb_LiesMich.ToString, False)
 
     End Sub
 

@@ -157,11 +157,11 @@ Public Class frm03ProtokolleMDI
 
             Dim Protokoll As klsProtokoll
             If OpenDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                For Each dtei As String In OpenDialog.FileNames
+                For Each Dateiname As String In OpenDialog.FileNames
 
 
                     Protokoll = New klsProtokoll
-                    Protokoll.Protokoll = dtei
+                    Protokoll.Protokoll = Dateiname
                     Protokoll.Zeichensatz = m_Zeichensatz.CodePage
 
                     Dim NeuesFenster As Boolean = True
@@ -169,7 +169,7 @@ Public Class frm03ProtokolleMDI
                     ' character set and activated, instead of getting a second window.
                     If MdiChildren.Length > 0 Then
                         For Each ff In MdiChildren
-                            If ff.ppProtokoll.Equals(dtei) = True Then
+                            If ff.ppProtokoll.Equals(Dateiname) = True Then
                                 NeuesFenster = False
                                 ff.ppZeichensatz = m_Zeichensatz
                                 ff.s_DateiLaden()
@@ -575,17 +575,17 @@ Public Class frm03ProtokolleMDI
 
                 ' Start one character after the current selection so the hit already selected is
                 ' skipped. Find selects the new hit, so the next F3 continues from there.
-                Dim SuchErgbnis As Integer = .Find(tscmbSuchbegriff.Text, Math.Min(StP + 1, .TextLength), rtbFO)
+                Dim Suchergebnis As Integer = .Find(tscmbSuchbegriff.Text, Math.Min(StP + 1, .TextLength), rtbFO)
 
-                If SuchErgbnis < 0 Then
+                If Suchergebnis < 0 Then
                     ' If nothing is found forward, search again from the start up to StP plus the
                     ' term length. This range still includes the hit at StP, so a single
                     ' occurrence is found again. Example: a 3-character term with StP = 10
                     ' searches characters 0 to 13.
-                    SuchErgbnis = .Find(tscmbSuchbegriff.Text, 0, StP + tscmbSuchbegriff.Text.Length, rtbFO)
+                    Suchergebnis = .Find(tscmbSuchbegriff.Text, 0, StP + tscmbSuchbegriff.Text.Length, rtbFO)
                 End If
 
-                If SuchErgbnis < 0 Then
+                If Suchergebnis < 0 Then
                     MessageBox.Show("Der Suchbegriff """ & tscmbSuchbegriff.Text & """ wurde nicht gefunden.", _
                     "Kein Treffer!", _
                     MessageBoxButtons.OK, _

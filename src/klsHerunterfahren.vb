@@ -89,8 +89,8 @@ Public Class klsHerunterfahren
     ''' if only one is read.
     ''' </summary>
     Private Structure LUID
-        Dim UsedPart As Integer
-        Dim IgnoredForNowHigh32BitPart As Integer
+        Dim LowPart As Integer
+        Dim HighPart As Integer
     End Structure
 
     Private Declare Function f_PrivilegJustieren Lib "advapi32" Alias "AdjustTokenPrivileges" _
