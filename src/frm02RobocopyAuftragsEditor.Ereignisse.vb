@@ -457,7 +457,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
     Private Sub s_Versionsfunktionen()
         'RobocopyVersions
 
-        Dim lblGehändert As Boolean = False
+        Dim blnGeändert As Boolean = False
         Dim lsbMeldung As New StringBuilder
 
         '-- XP010 Anpassungen
@@ -467,7 +467,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_SECFIX.Checked Then
                 chkCOO_SECFIX.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /SECFIX deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             ' Each option is unchecked before it is disabled, so no option stays active while the
             ' user can no longer change it.
@@ -477,7 +477,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_TIMFIX.Checked Then
                 chkCOO_TIMFIX.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /TIMFIX deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_TIMFIX.Enabled = False
 
@@ -485,7 +485,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkDatenDCopyT.Checked Then
                 chkDatenDCopyT.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /DCOPY:T deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkDatenDCopyT.Enabled = False
 
@@ -493,13 +493,13 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If radAttributCAdd.Checked Then
                 radAttributCAdd.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /A+:C deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             '-- /A-:C
             If radAttributCRem.Checked Then
                 radAttributCRem.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /A-:C deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             ' The whole compressed group is disabled, but both of its radios are cleared one by
             ' one first. Disabling the group alone would keep a checked choice.
@@ -509,13 +509,13 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If radAttributEAdd.Checked Then
                 radAttributEAdd.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /A+:E deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             '-- /A-:E
             If radAttributERem.Checked Then
                 radAttributERem.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /A-:E deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             grpAttEncrypted.Enabled = False
 
@@ -523,7 +523,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_EFSRAW.Checked Then
                 chkCOO_EFSRAW.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /EFSRAW deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_EFSRAW.Enabled = False
 
@@ -531,7 +531,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_SL.Checked Then
                 chkCOO_SL.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /SL deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_SL.Enabled = False
 
@@ -539,7 +539,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_MT.Checked Then
                 chkCOO_MT.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /MT deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_MT.Enabled = False
 
@@ -551,7 +551,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkFSODST.Checked Then
                 chkFSODST.Checked = False
                 lsbMeldung.AppendLine("Dateiauswahloption /DST deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkFSODST.Enabled = False
 
@@ -559,7 +559,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkFSOXJD.Checked Then
                 chkFSOXJD.Checked = False
                 lsbMeldung.AppendLine("Dateiauswahloption /XJD deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkFSOXJD.Enabled = False
 
@@ -567,7 +567,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkFSOXJF.Checked Then
                 chkFSOXJF.Checked = False
                 lsbMeldung.AppendLine("Dateiauswahloption /XJF deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkFSOXJF.Enabled = False
 
@@ -578,7 +578,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
                 ' not fill in defaults here.
                 radLogAppend.Checked = True
                 lsbMeldung.AppendLine("Protokollierungsoption /UNILOG+ geändert zu /LOG+!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             radUniLogAppend.Enabled = False
 
@@ -587,7 +587,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
                 ' Same mapping as above: /UNILOG becomes /LOG so logging stays on.
                 radLogOverwrite.Checked = True
                 lsbMeldung.AppendLine("Protokollierungsoption /UNILOG geändert zu /LOG!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             radUniLogOverwrite.Enabled = False
 
@@ -595,7 +595,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkLog_BYTES.Checked Then
                 chkLog_BYTES.Checked = False
                 lsbMeldung.AppendLine("Protokollierungsoption /BYTES deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkLog_BYTES.Enabled = False
 
@@ -603,12 +603,12 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkLog_UNICODE.Checked Then
                 chkLog_UNICODE.Checked = False
                 lsbMeldung.AppendLine("Protokollierungsoption /UNICODE deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkLog_UNICODE.Enabled = False
 
             '-- MessageBox zusammenstellen und anzeigen
-            If lblGehändert Then
+            If blnGeändert Then
                 MessageBox.Show(lsbMeldung.ToString, "XP010 Restriktionen angewendet", 'Titel
                                 MessageBoxButtons.OK, 'Which buttons do you want the message box to have?
                                 MessageBoxIcon.Exclamation, 'Which icon do you want to appear on the message box?
@@ -639,7 +639,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_EFSRAW.Checked Then
                 chkCOO_EFSRAW.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /EFSRAW deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_EFSRAW.Enabled = False
 
@@ -647,7 +647,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_SL.Checked Then
                 chkCOO_SL.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /SL deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_SL.Enabled = False
 
@@ -655,7 +655,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             If chkCOO_MT.Checked Then
                 chkCOO_MT.Checked = False
                 lsbMeldung.AppendLine("Kopieroption /MT deaktiviert!")
-                lblGehändert = True
+                blnGeändert = True
             End If
             chkCOO_MT.Enabled = False
 
@@ -683,7 +683,7 @@ Partial Public Class frm02RobocopyAuftragsEditor
             chkLog_UNICODE.Enabled = True
 
             '-- MessageBox zusammenstellen und anzeigen
-            If lblGehändert Then
+            If blnGeändert Then
                 MessageBox.Show(lsbMeldung.ToString, "XP026 Restriktionen angewendet", 'Titel
                                 MessageBoxButtons.OK, 'Which buttons do you want the message box to have?
                                 MessageBoxIcon.Exclamation, 'Which icon do you want to appear on the message box?
@@ -743,8 +743,8 @@ Partial Public Class frm02RobocopyAuftragsEditor
             chkLog_UNICODE.Enabled = True
 
             '-- MessageBox zusammenstellen und anzeigen
-            If lblGehändert Then
-                ' Nothing in the XP027 block sets lblGehändert, so this box appears only if an
+            If blnGeändert Then
+                ' Nothing in the XP027 block sets blnGeändert, so this box appears only if an
                 ' earlier block in the same call set it.
                 MessageBox.Show(lsbMeldung.ToString, "XP027 Restriktionen angewendet", 'Titel
                                 MessageBoxButtons.OK, 'Which buttons do you want the message box to have?
